@@ -52,4 +52,27 @@ Public Class Form1Tests
             Assert.Equal("1234 -567", Digita(f, f.Button2, "1234 567"))
         End Using
     End Sub
+
+    Private Shared Function Avisa(f As Form1, botoes As Button(), digitos As String) As Boolean
+        Dim avisou = False
+        AddHandler f.ToolTip1.Popup, Sub(s, e) avisou = avisou Or e.AssociatedControl Is f.mskTextBox
+        For Each botao In botoes
+            Digita(f, botao, digitos)
+        Next
+        f.Button1.Focus()
+        Return avisou
+    End Function
+
+    <Fact>
+    Public Sub Button5ValidaAData()
+        Using f As New Form1()
+            Assert.True(Avisa(f, {f.Button5}, "31022020"))
+        End Using
+        Using f As New Form1()
+            Assert.False(Avisa(f, {f.Button5}, "29022024"))
+        End Using
+        Using f As New Form1()
+            Assert.False(Avisa(f, {f.Button5, f.Button4}, "31022020"))
+        End Using
+    End Sub
 End Class
